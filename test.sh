@@ -11,7 +11,7 @@ tmp=$(mktemp -d)
 Xvfb -displayfd 3 -screen 0 800x600x24 3>"$tmp/display" 2>/dev/null & xvfb=$!
 trap 'kill $xvfb; rm -rf "$tmp"' EXIT
 while [ ! -s "$tmp/display" ]; do sleep 0.1; done
-export DISPLAY=:$(cat "$tmp/display") MONO_IOMAP=all MONO_REGISTRY_PATH=$tmp/registry XDG_DATA_HOME=$tmp/data
+export DISPLAY=:$(cat "$tmp/display") MONO_IOMAP=all MONO_REGISTRY_PATH=$tmp/registry XDG_DATA_HOME=$tmp/data ProgramFiles=$PWD/stubs
 mkdir -p "$MONO_REGISTRY_PATH/LocalMachine/software/microsoft/windows/currentversion/run"
 mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
     tests/bin/Debug/net48/MSEUpdateUtility.Tests.dll -parallel none
