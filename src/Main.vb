@@ -46,10 +46,14 @@ Public Class Main
         ' keep matching the registry. The value is named by ProductName, and removal must use that
         ' same name.
         If chkStartup.Checked And My.Settings.RunOnStartup = 0 Then
-            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True).SetValue(Application.ProductName, Application.ExecutablePath)
+            Using runKey = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+                runKey.SetValue(Application.ProductName, Application.ExecutablePath)
+            End Using
             My.Settings.RunOnStartup = 1
         ElseIf Not chkStartup.Checked And My.Settings.RunOnStartup = 1 Then
-            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True).DeleteValue(Application.ProductName)
+            Using runKey = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+                runKey.DeleteValue(Application.ProductName)
+            End Using
             My.Settings.RunOnStartup = 0
         End If
         My.Settings.Save()
