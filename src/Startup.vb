@@ -27,12 +27,13 @@ Module Startup
     ' Runs the antivirus's definitions updater when an update is due, and records when it succeeded.
     Sub UpdateIfDue(atStart As Boolean)
         If Not UpdateDue(My.Settings.UpdateInterval, My.Settings.LastUpdateDisplay, atStart) Then Return
-        Dim updater = Process.Start(Environ("ProgramFiles") & "\Microsoft Security Client\MpCmdRun.exe", "-SignatureUpdate")
-        updater.WaitForExit()
-        If updater.ExitCode = 0 Then
-            My.Settings.LastUpdateDisplay = CStr(Now)
-            My.Settings.Save()
-        End If
+        Using updater = Process.Start(Environ("ProgramFiles") & "\Microsoft Security Client\MpCmdRun.exe", "-SignatureUpdate")
+            updater.WaitForExit()
+            If updater.ExitCode = 0 Then
+                My.Settings.LastUpdateDisplay = CStr(Now)
+                My.Settings.Save()
+            End If
+        End Using
     End Sub
 
     Function UpdateDue(interval As String, lastUpdate As String, atStart As Boolean) As Boolean
