@@ -29,8 +29,8 @@ Partial Class Main
         Me.rbtnMonthly = New System.Windows.Forms.RadioButton()
         Me.rbtnStartup = New System.Windows.Forms.RadioButton()
         Me.lblUpdateStatus = New System.Windows.Forms.Label()
+        Me.lblLastUpdated = New System.Windows.Forms.Label()
         Me.lblLastUpdateDisplay = New System.Windows.Forms.Label()
-        Me.lblLastUpdateDisplay2 = New System.Windows.Forms.Label()
         Me.picUpdateStatus = New System.Windows.Forms.PictureBox()
         Me.btnSave = New System.Windows.Forms.Button()
         Me.btnExit = New System.Windows.Forms.Button()
@@ -118,29 +118,29 @@ Partial Class Main
         Me.lblUpdateStatus.TabIndex = 6
         Me.lblUpdateStatus.Text = "Update Completed..."
         '
+        'lblLastUpdated
+        '
+        Me.lblLastUpdated.AutoSize = True
+        Me.lblLastUpdated.BackColor = System.Drawing.Color.Transparent
+        Me.lblLastUpdated.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblLastUpdated.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.lblLastUpdated.Location = New System.Drawing.Point(75, 37)
+        Me.lblLastUpdated.Name = "lblLastUpdated"
+        Me.lblLastUpdated.Size = New System.Drawing.Size(86, 16)
+        Me.lblLastUpdated.TabIndex = 8
+        Me.lblLastUpdated.Text = "Last updated:"
+        '
         'lblLastUpdateDisplay
         '
         Me.lblLastUpdateDisplay.AutoSize = True
         Me.lblLastUpdateDisplay.BackColor = System.Drawing.Color.Transparent
         Me.lblLastUpdateDisplay.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblLastUpdateDisplay.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lblLastUpdateDisplay.Location = New System.Drawing.Point(75, 37)
+        Me.lblLastUpdateDisplay.Location = New System.Drawing.Point(159, 37)
         Me.lblLastUpdateDisplay.Name = "lblLastUpdateDisplay"
-        Me.lblLastUpdateDisplay.Size = New System.Drawing.Size(86, 16)
-        Me.lblLastUpdateDisplay.TabIndex = 8
-        Me.lblLastUpdateDisplay.Text = "Last updated:"
-        '
-        'lblLastUpdateDisplay2
-        '
-        Me.lblLastUpdateDisplay2.AutoSize = True
-        Me.lblLastUpdateDisplay2.BackColor = System.Drawing.Color.Transparent
-        Me.lblLastUpdateDisplay2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblLastUpdateDisplay2.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lblLastUpdateDisplay2.Location = New System.Drawing.Point(159, 37)
-        Me.lblLastUpdateDisplay2.Name = "lblLastUpdateDisplay2"
-        Me.lblLastUpdateDisplay2.Size = New System.Drawing.Size(29, 16)
-        Me.lblLastUpdateDisplay2.TabIndex = 9
-        Me.lblLastUpdateDisplay2.Text = "N/A"
+        Me.lblLastUpdateDisplay.Size = New System.Drawing.Size(29, 16)
+        Me.lblLastUpdateDisplay.TabIndex = 9
+        Me.lblLastUpdateDisplay.Text = "N/A"
         '
         'picUpdateStatus
         '
@@ -246,8 +246,8 @@ Partial Class Main
         Me.Controls.Add(Me.lblProgrammer)
         Me.Controls.Add(Me.btnExit)
         Me.Controls.Add(Me.btnSave)
-        Me.Controls.Add(Me.lblLastUpdateDisplay2)
         Me.Controls.Add(Me.lblLastUpdateDisplay)
+        Me.Controls.Add(Me.lblLastUpdated)
         Me.Controls.Add(Me.picUpdateStatus)
         Me.Controls.Add(Me.lblUpdateStatus)
         Me.Controls.Add(Me.rbtnStartup)
@@ -274,8 +274,8 @@ Partial Class Main
     Friend WithEvents rbtnStartup As System.Windows.Forms.RadioButton
     Friend WithEvents lblUpdateStatus As System.Windows.Forms.Label
     Friend WithEvents picUpdateStatus As System.Windows.Forms.PictureBox
+    Friend WithEvents lblLastUpdated As System.Windows.Forms.Label
     Friend WithEvents lblLastUpdateDisplay As System.Windows.Forms.Label
-    Friend WithEvents lblLastUpdateDisplay2 As System.Windows.Forms.Label
     Friend WithEvents btnSave As System.Windows.Forms.Button
     Friend WithEvents btnExit As System.Windows.Forms.Button
     Friend WithEvents lblProgrammer As System.Windows.Forms.Label

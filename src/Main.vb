@@ -5,7 +5,7 @@ Public Class Main
     End Sub
 
     Private Sub Main_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
-        lblLastUpdateDisplay2.Text = My.Settings.LastUpdateDisplay
+        lblLastUpdateDisplay.Text = My.Settings.LastUpdateDisplay
         ' "N/A" marks a never-updated state and matches the label's designer text.
         If My.Settings.LastUpdateDisplay = "N/A" Then
             lblUpdateStatus.Text = "Never Updated!"

@@ -22,7 +22,7 @@ Public Class MainTests
         My.Settings.UpdateInterval = "monthly"
         Dim form = ShownMain()
         Assert.Equal("Never Updated!", form.lblUpdateStatus.Text)
-        Assert.Equal("N/A", form.lblLastUpdateDisplay2.Text)
+        Assert.Equal("N/A", form.lblLastUpdateDisplay.Text)
         Assert.True(form.rbtnMonthly.Checked)
         Assert.False(form.chkStartup.Checked)
         form.Close()

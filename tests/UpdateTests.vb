@@ -28,7 +28,7 @@ Public Class UpdateTests
         Dim form As New Main
         form.Show()
         Assert.Equal("Update Completed...", form.lblUpdateStatus.Text)
-        Assert.Equal(My.Settings.LastUpdateDisplay, form.lblLastUpdateDisplay2.Text)
+        Assert.Equal(My.Settings.LastUpdateDisplay, form.lblLastUpdateDisplay.Text)
         form.Close()
     End Sub
 
