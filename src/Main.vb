@@ -9,7 +9,7 @@ Public Class Main
         ' "N/A" marks a never-updated state and matches the label's designer text.
         If My.Settings.LastUpdateDisplay = "N/A" Then
             lblUpdateStatus.Text = "Never Updated!"
-            picUpdateStatus.Image = My.Resources.Resources.Never
+            picUpdateStatus.Image = My.Resources.Never
         End If
         ' An unknown value leaves no option checked, so Save keeps the stored interval.
         If My.Settings.UpdateInterval = "daily" Then
